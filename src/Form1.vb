@@ -7,7 +7,7 @@ Imports System.Globalization
 Public Class Form1
 
     Dim DecimalSepartor As String 'Getting current setting deciamal separator 
-    Dim LockChar As Single
+    Dim LockChar As Keys
 
 
     Private Sub txtYesterdayClose_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtYesterdayClose.Validating
@@ -39,11 +39,10 @@ Public Class Form1
         DecimalSepartor = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
         If DecimalSepartor = "," Then
-            ' 190 and 188 are the Keys values for the period and comma keys, so the key that is
-            ' not this culture's decimal separator is blocked in the input boxes.
-            LockChar = 190
+            ' The key that is not this culture's decimal separator is blocked in the input boxes.
+            LockChar = Keys.OemPeriod
         Else
-            LockChar = 188
+            LockChar = Keys.Oemcomma
         End If
 
     End Sub
