@@ -78,7 +78,6 @@ Public Class Form1
 
 
         Dim BuyAtValue As Single
-        Dim ShortSellAtValue As Single
         Dim tmp As Decimal
         If txtYesterdayClose.Text.Length = 0 Then
 
@@ -168,9 +167,6 @@ Public Class Form1
         ' Rounding follows the pair selected at the moment of the call, not when the value was
         ' entered.
         Dim strCurrentcurreny As String = cmbCurrencyPair.Text
-        Dim numberOfDigits As Integer
-        returnValue = Number
-        numberOfDigits = Number.ToString.Length
 
 
         'Start formatting
