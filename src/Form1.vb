@@ -78,7 +78,6 @@ Public Class Form1
 
 
         Dim BuyAtValue As Single
-        Dim tmp As Decimal
         If txtYesterdayClose.Text.Length = 0 Then
 
         Else
@@ -132,30 +131,22 @@ Public Class Form1
             ' Offsets were added to unrounded values, and rounding happens only here, once per
             ' box. Every box must hold text that parses in the current culture before this block
             ' runs.
-            tmp = CDec(BuyAtValue.ToString)
-            txtBuyXAt.Text = formatNumber(Convert.ToDouble(tmp))
+            txtBuyXAt.Text = formatNumber(CDec(BuyAtValue.ToString))
 
-            tmp = CDec(txtPlaceYourTargetAt.Text)
-            txtPlaceYourTargetAt.Text = formatNumber(Convert.ToDouble(tmp))
+            txtPlaceYourTargetAt.Text = formatNumber(CDec(txtPlaceYourTargetAt.Text))
 
-            tmp = CDec(txtPlaceYourStopLossAt.Text)
-            txtPlaceYourStopLossAt.Text = formatNumber(Convert.ToDouble(tmp))
+            txtPlaceYourStopLossAt.Text = formatNumber(CDec(txtPlaceYourStopLossAt.Text))
 
-            tmp = CDec(txtMoveYourStopLossToBreakevenAt.Text)
-            txtMoveYourStopLossToBreakevenAt.Text = formatNumber(Convert.ToDouble(tmp))
+            txtMoveYourStopLossToBreakevenAt.Text = formatNumber(CDec(txtMoveYourStopLossToBreakevenAt.Text))
 
             'Calculating Short sell at next
-            tmp = CDec(txtShortSellXAt.Text)
-            txtShortSellXAt.Text = formatNumber(Convert.ToDouble(tmp))
+            txtShortSellXAt.Text = formatNumber(CDec(txtShortSellXAt.Text))
 
-            tmp = CDec(txtPlaceYourTargetAt2.Text)
-            txtPlaceYourTargetAt2.Text = formatNumber(Convert.ToDouble(tmp))
+            txtPlaceYourTargetAt2.Text = formatNumber(CDec(txtPlaceYourTargetAt2.Text))
 
-            tmp = CDec(txtPlaceYourStopLossAt2.Text)
-            txtPlaceYourStopLossAt2.Text = formatNumber(Convert.ToDouble(tmp))
+            txtPlaceYourStopLossAt2.Text = formatNumber(CDec(txtPlaceYourStopLossAt2.Text))
 
-            tmp = CDec(txtMoveYourStopLossToBreakevenAt2.Text)
-            txtMoveYourStopLossToBreakevenAt2.Text = formatNumber((Convert.ToDouble(tmp)))
+            txtMoveYourStopLossToBreakevenAt2.Text = formatNumber(CDec(txtMoveYourStopLossToBreakevenAt2.Text))
 
         End If
 
@@ -173,11 +164,9 @@ Public Class Form1
         If strCurrentcurreny = "USD/JPY" Or strCurrentcurreny = "EUR/JPY" Or strCurrentcurreny = "GBP/JPY" Then
             ' JPY pairs show two decimals and all others show four. For example, 1.23456 is shown
             ' as "1.2346".
-            returnValue = Math.Round(Convert.ToDouble(Number), 2)
-            returnValue = Convert.ToDouble(returnValue).ToString("#.00")
+            returnValue = Math.Round(Number, 2).ToString("#.00")
         Else
-            returnValue = Math.Round(Convert.ToDouble(Number), 4)
-            returnValue = Convert.ToDouble(returnValue).ToString("#.0000")
+            returnValue = Math.Round(Number, 4).ToString("#.0000")
         End If
         formatNumber = returnValue
 
